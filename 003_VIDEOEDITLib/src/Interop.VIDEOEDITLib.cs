@@ -467,6 +467,15 @@ namespace VIDEOEDITLib {
     [System.Runtime.InteropServices.ComSourceInterfacesAttribute("VIDEOEDITLib._DVideoEditEvents\0\0")]
     [System.Runtime.InteropServices.ComImport()]
     public class VideoEditClass : _DVideoEdit, VideoEdit, _DVideoEditEvents_Event {
+
+        public virtual extern event _DVideoEditEvents_CompleteEventHandler Complete;
+
+        public virtual extern event _DVideoEditEvents_ProcessingEventHandler Processing;
+
+        public virtual extern event _DVideoEditEvents_OnPlayingEventHandler OnPlaying;
+
+        [System.Runtime.InteropServices.DispIdAttribute(1)]
+        public virtual extern string LicenseKey { [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime)] get; [param: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType=System.Runtime.CompilerServices.MethodCodeType.Runtime)] set; }
         
         /// <summary>
         /// Calls reach the component by DispId, not by method order or name, so each number here

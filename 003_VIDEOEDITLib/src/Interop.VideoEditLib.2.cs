@@ -58,6 +58,9 @@ namespace VIDEOEDITLib {
     [System.Runtime.InteropServices.InterfaceTypeAttribute(((short)(2)))]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public interface _DVideoEdit {
+
+        [System.Runtime.InteropServices.DispIdAttribute(1)]
+        string LicenseKey { [return: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] get; [param: System.Runtime.InteropServices.MarshalAsAttribute(System.Runtime.InteropServices.UnmanagedType.BStr)] set; }
         
         /// <summary>
         /// Renders the current timeline to the named file. Progress arrives through the Processing
