@@ -18,7 +18,7 @@ Public Class Form1
     ''' the profile editor.
     ''' </summary>
     Dim dir As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.MyDocuments)
-    Private frmProgress As Form2
+    Friend frmProgress As Form2
 
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Offers.Show()
@@ -128,7 +128,7 @@ Public Class Form1
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Timer1 ticks every 33 ms, which gives about 30 frames per second of drawing time.
-        PictureBox1.Image.Save(dir & "\DoodleIt\temp\" & x & ".jpg")
+        PictureBox1.Image.Save(Path.Combine(dir, "DoodleIt", "temp", x & ".jpg"))
         x = x + 1
     End Sub
 
@@ -359,15 +359,27 @@ Public Class Form1
     End Sub
 
     Private Sub ProfileEditorHelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProfileEditorHelpToolStripMenuItem.Click
-        System.Diagnostics.Process.Start(dir & "\DoodleIt\Profiles\ProfEdit.chm")
+        OpenOnDesktop(dir & "\DoodleIt\Profiles\ProfEdit.chm")
     End Sub
 
     Private Sub VideoHelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VideoHelpToolStripMenuItem.Click
-        System.Diagnostics.Process.Start("http://www.vendor.example/doodleithelp.html")
+        OpenOnDesktop("http://www.vendor.example/doodleithelp.html")
     End Sub
 
     Private Sub FAQToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FAQToolStripMenuItem.Click
-        System.Diagnostics.Process.Start("http://www.vendor.example/faq.html")
+        OpenOnDesktop("http://www.vendor.example/faq.html")
+    End Sub
+
+    ''' <summary>
+    ''' Hands a document or an address to the desktop. Mono's shell execute cannot open them on
+    ''' Unix, so there the address, or the document's real path, goes to xdg-open.
+    ''' </summary>
+    Private Sub OpenOnDesktop(ByVal target As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            System.Diagnostics.Process.Start("xdg-open", """" & target.Replace("\", "/") & """")
+        Else
+            System.Diagnostics.Process.Start(target)
+        End If
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
