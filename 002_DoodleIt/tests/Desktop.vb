@@ -62,10 +62,5 @@ Public MustInherit Class Desktop
         For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
             open.Dispose()
         Next
-        Global.DoodleIt.My.MyProject.Forms.Form1 = Nothing
-        Global.DoodleIt.My.MyProject.Forms.Offers = Nothing
-        Global.DoodleIt.My.MyProject.Forms.Save = Nothing
-        Global.DoodleIt.My.MyProject.Forms.About = Nothing
-        Global.DoodleIt.My.MyProject.Forms.License = Nothing
     End Sub
 End Class

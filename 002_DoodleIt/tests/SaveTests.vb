@@ -11,7 +11,7 @@ Public Class SaveTests
         Return Global.DoodleIt.My.MyProject.Forms.Save
     End Function
 
-    Private Shared Function Ffmpeg(ByVal program As String, ByVal args As String) As String
+    Private Shared Function ReadOutput(ByVal program As String, ByVal args As String) As String
         Dim info As New ProcessStartInfo(program, args) With {.UseShellExecute = False, .RedirectStandardOutput = True}
         Using run As Process = Process.Start(info)
             Dim output As String = run.StandardOutput.ReadToEnd()
@@ -30,8 +30,8 @@ Public Class SaveTests
         Assert.Equal({"Save/Preview Completed"}, said)
         Assert.Equal(main.frmProgress.ProgressBar1.Maximum, main.frmProgress.ProgressBar1.Value)
         Assert.True(main.frmProgress.IsDisposed)
-        Assert.Equal("wmv2", Ffmpeg("ffprobe", "-v error -select_streams v -show_entries stream=codec_name -of csv=p=0 """ & Target & """"))
-        Dim seconds As Double = Double.Parse(Ffmpeg("ffprobe", "-v error -show_entries format=duration -of csv=p=0 """ & Target & """"), Globalization.CultureInfo.InvariantCulture)
+        Assert.Equal("wmv2", ReadOutput("ffprobe", "-v error -select_streams v -show_entries stream=codec_name -of csv=p=0 """ & Target & """"))
+        Dim seconds As Double = Double.Parse(ReadOutput("ffprobe", "-v error -show_entries format=duration -of csv=p=0 """ & Target & """"), Globalization.CultureInfo.InvariantCulture)
         Assert.InRange(seconds, frames * 0.033 - 0.1, frames * 0.033 + 0.1)
     End Sub
 
@@ -70,7 +70,7 @@ Public Class SaveTests
         Dim save As Save = OpenSaveWindow(main)
         AnswerOK(Sub() save.btnSave.PerformClick())
         Dim first As String = Path.Combine(Path.GetTempPath(), "doodleit-first.png")
-        Ffmpeg("ffmpeg", "-v error -y -i """ & Target & """ -frames:v 1 """ & first & """")
+        ReadOutput("ffmpeg", "-v error -y -i """ & Target & """ -frames:v 1 """ & first & """")
         Using picture As New Bitmap(first)
             Dim centre As Color = picture.GetPixel(32, 24)
             Assert.True(centre.B > 200 AndAlso centre.R < 50, centre.ToString())
