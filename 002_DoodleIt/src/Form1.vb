@@ -67,6 +67,7 @@ Public Class Form1
     End Sub
 
     Private m_Drawing As Boolean
+    Private MyCursor As Windows.Forms.Cursor
     Private m_LastX, m_LastY As Integer
 
     Private Sub PictureBox1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
@@ -79,7 +80,7 @@ Public Class Form1
     End Sub
 
     Private Sub PictureBox1_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.MouseEnter
-        Dim MyCursor As New Windows.Forms.Cursor(New IO.MemoryStream(My.Resources.pencil))
+        If MyCursor Is Nothing Then MyCursor = New Windows.Forms.Cursor(New IO.MemoryStream(My.Resources.pencil))
         Me.Cursor = MyCursor
     End Sub
 
@@ -99,9 +100,6 @@ Public Class Form1
 
             Dim gr As Graphics = Graphics.FromImage(thePicture)
 
-            ' Make a pen to draw with
-            Dim myPen As New Pen(Color.FromArgb(myAlpha, myUserColor), myPenWidth)
-
             If m_Drawing Then
                 myUserColor = Panel1.BackColor
                 ' TrackBar2 runs from 0 to 255, which keeps this within the alpha range
@@ -109,11 +107,15 @@ Public Class Form1
                 myAlpha = TrackBar2.Value
                 ' TrackBar1 has a minimum of 1, so the pen width is never zero.
                 myPenWidth = TrackBar1.Value
+                ' Make a pen to draw with
+                Dim myPen As New Pen(Color.FromArgb(myAlpha, myUserColor), myPenWidth)
                 gr.DrawLine(myPen, m_LastX, m_LastY, e.X, e.Y)
+                myPen.Dispose()
                 m_LastX = e.X
                 m_LastY = e.Y
 
             End If
+            gr.Dispose()
             ' Assigning the image again makes the picture box repaint with the new stroke.
             PictureBox1.Image = thePicture
 
@@ -182,7 +184,11 @@ Public Class Form1
 
             ' Draw the bitmap onto the screen
             gr.DrawImage(thePicture, 0, 0)
+            gr.Dispose()
+            thePicture.Dispose()
+            Dim oldPicture As Image = PictureBox1.Image
             PictureBox1.Image = newPicture
+            oldPicture.Dispose()
 
         End If
     End Sub
@@ -210,6 +216,7 @@ Public Class Form1
                 gr.DrawImage(img, New Rectangle(0, 0, targetX, targetY))
 
             End Using
+            img.Dispose()
 
             ' Set PictureBox1.Image to the bitmap
             PictureBox1.Image = bmp
@@ -248,7 +255,11 @@ Public Class Form1
 
             ' Draw the bitmap onto the screen
             gr.DrawImage(thePicture, 0, 0)
+            gr.Dispose()
+            thePicture.Dispose()
+            Dim oldPicture As Image = PictureBox1.Image
             PictureBox1.Image = newPicture
+            oldPicture.Dispose()
 
         Else
             btnScreen.Text = "Greenscreen"
@@ -276,7 +287,11 @@ Public Class Form1
 
             ' Draw the bitmap onto the screen
             gr.DrawImage(thePicture, 0, 0)
+            gr.Dispose()
+            thePicture.Dispose()
+            Dim oldPicture As Image = PictureBox1.Image
             PictureBox1.Image = newPicture
+            oldPicture.Dispose()
 
         End If
 
@@ -345,11 +360,11 @@ Public Class Form1
     End Sub
 
     Private Sub AxVideoEdit1_Processing(ByVal sender As System.Object, ByVal e As AxVIDEOEDITLib._DVideoEditEvents_ProcessingEvent) Handles AxVideoEdit1.Processing
-        frmProgress.ProgressBar1.Value = CInt(e.iCurPos)
         ' A zero duration leaves the previous maximum in place.
         If (e.iDuration <> 0) Then
             frmProgress.ProgressBar1.Maximum = CInt(e.iDuration)
         End If
+        frmProgress.ProgressBar1.Value = CInt(e.iCurPos)
 
     End Sub
 
