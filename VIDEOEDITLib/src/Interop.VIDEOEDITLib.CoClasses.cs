@@ -72,7 +72,7 @@ namespace VIDEOEDITLib {
         public void Finalize() {
             System.Threading.Monitor.Enter(this);
             try {
-                if ((this.m_ConnectionPoint != null)) {
+                if (this.m_ConnectionPoint != null) {
                     foreach (_DVideoEditEvents_SinkHelper tmpSinkHelper in this.m_aEventSinkHelpers) {
                         this.m_ConnectionPoint.Unadvise(tmpSinkHelper.m_dwCookie);
                     }

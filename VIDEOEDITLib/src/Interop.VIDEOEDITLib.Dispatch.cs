@@ -6,8 +6,8 @@ namespace VIDEOEDITLib {
     /// from the GUID below, so the class has no managed bodies and every member is forwarded to the
     /// registered component.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(2)))]
-    [System.Runtime.InteropServices.ClassInterfaceAttribute(((short)(0)))]
+    [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
+    [System.Runtime.InteropServices.ClassInterface(System.Runtime.InteropServices.ClassInterfaceType.None)]
     [System.Runtime.InteropServices.GuidAttribute("51F9D109-B50D-48B9-ACB3-C950CA24EBFA")]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public class WMVProfilesClass : IWMVProfiles, WMVProfiles {
@@ -53,9 +53,9 @@ namespace VIDEOEDITLib {
     /// the DispId on each member, not by order in this declaration, so a DispId must never be
     /// changed or reused.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4112)))]
+    [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable | System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
     [System.Runtime.InteropServices.GuidAttribute("7B767626-7643-484B-B1F3-23B6C09E8D7C")]
-    [System.Runtime.InteropServices.InterfaceTypeAttribute(((short)(2)))]
+    [System.Runtime.InteropServices.InterfaceType(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public interface _DVideoEdit {
 
@@ -259,9 +259,9 @@ namespace VIDEOEDITLib {
     /// Outgoing event interface the component calls on its sinks; the delegates below match these
     /// signatures one for one.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(4096)))]
+    [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     [System.Runtime.InteropServices.GuidAttribute("7F1CE81D-5274-4B33-8207-5DC2D457D5D9")]
-    [System.Runtime.InteropServices.InterfaceTypeAttribute(((short)(2)))]
+    [System.Runtime.InteropServices.InterfaceType(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
     [System.Runtime.InteropServices.ComImportAttribute()]
     public interface _DVideoEditEvents {
         

@@ -43,10 +43,8 @@ namespace VIDEOEDITLib {
         /// required, not optional.
         /// </summary>
         public void Complete() {
-            if ((((this.m_CompleteDelegate == null) != true))) {
+            if (this.m_CompleteDelegate != null) {
                 this.m_CompleteDelegate();
-            }
-            else {
             }
         }
         
@@ -55,18 +53,14 @@ namespace VIDEOEDITLib {
         /// component and the handler type.
         /// </summary>
         public void Processing(double a, double b) {
-            if ((((this.m_ProcessingDelegate == null) != true))) {
+            if (this.m_ProcessingDelegate != null) {
                 this.m_ProcessingDelegate(a, b);
-            }
-            else {
             }
         }
         
         public void OnPlaying(double a) {
-            if ((((this.m_OnPlayingDelegate == null) != true))) {
+            if (this.m_OnPlayingDelegate != null) {
                 this.m_OnPlayingDelegate(a);
-            }
-            else {
             }
         }
         
@@ -89,31 +83,14 @@ namespace VIDEOEDITLib {
         
         /// <summary>
         /// Looks up the connection point for the event source interface and starts an empty sink
-        /// list. The byte array is that interface's IID and must match what the component exposes.
+        /// list. tmpIID is the IID of _DVideoEditEvents, which the component exposes.
         /// If the lookup throws, m_ConnectionPoint stays null, and the next add tries again.
         /// </summary>
         private void Init() {
             System.Runtime.InteropServices.ComTypes.IConnectionPoint tmpConnectionPoint = null;
-            System.Guid tmpIID;
-            tmpIID = new System.Guid(new byte[] {
-                        29,
-                        232,
-                        28,
-                        127,
-                        116,
-                        82,
-                        51,
-                        75,
-                        130,
-                        7,
-                        93,
-                        194,
-                        212,
-                        87,
-                        213,
-                        217});
+            System.Guid tmpIID = typeof(_DVideoEditEvents).GUID;
             m_ConnectionPointContainer.FindConnectionPoint(ref tmpIID, out tmpConnectionPoint);
-            m_ConnectionPoint = ((System.Runtime.InteropServices.ComTypes.IConnectionPoint)(tmpConnectionPoint));
+            m_ConnectionPoint = tmpConnectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         
@@ -129,7 +106,7 @@ namespace VIDEOEDITLib {
             try {
                 // m_ConnectionPoint is null before the first add and again after the last remove,
                 // so the connection is set up lazily on demand.
-                if ((((this.m_ConnectionPoint == null) == true))) {
+                if (this.m_ConnectionPoint == null) {
                     this.Init();
                 }
                 _DVideoEditEvents_SinkHelper tmpSinkHelper = new _DVideoEditEvents_SinkHelper();
@@ -157,14 +134,14 @@ namespace VIDEOEDITLib {
         public void remove_Complete(_DVideoEditEvents_CompleteEventHandler obj) {
             System.Threading.Monitor.Enter(this);
             try {
-                if ((this.m_aEventSinkHelpers != null)) {
+                if (this.m_aEventSinkHelpers != null) {
                     int tmpCount = this.m_aEventSinkHelpers.Count;
                     int i;
-                    for (i = 0; (i < tmpCount); i = (i + 1)) {
+                    for (i = 0; i < tmpCount; i++) {
                         _DVideoEditEvents_SinkHelper tmpSinkHelper = ((_DVideoEditEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
                         // Delegate.Equals compares target and method, so a new delegate built from
                         // the same handler method on the same object will match.
-                        if ((((tmpSinkHelper.m_CompleteDelegate != null) && ((tmpSinkHelper.m_CompleteDelegate.Equals(obj) == true))))) {
+                        if (tmpSinkHelper.m_CompleteDelegate != null && tmpSinkHelper.m_CompleteDelegate.Equals(obj)) {
                             // Removing while iterating is only valid because the loop breaks right
                             // after this. Without the break, tmpCount and i would no longer match
                             // the shrunken list.
@@ -174,9 +151,7 @@ namespace VIDEOEDITLib {
                             // list is now empty. The count covers sinks of all three event kinds,
                             // so the connection point stays open while any Complete, Processing or
                             // OnPlaying handler is still attached.
-                            if ((tmpCount > 1)) {
-                            }
-                            else {
+                            if (tmpCount <= 1) {
                                 // Dropping the connection point and the list after the last sink
                                 // is gone lets the next add call Init again and get a fresh
                                 // connection point.
@@ -197,7 +172,7 @@ namespace VIDEOEDITLib {
         public void add_Processing(_DVideoEditEvents_ProcessingEventHandler obj) {
             System.Threading.Monitor.Enter(this);
             try {
-                if ((((this.m_ConnectionPoint == null) == true))) {
+                if (this.m_ConnectionPoint == null) {
                     this.Init();
                 }
                 _DVideoEditEvents_SinkHelper tmpSinkHelper = new _DVideoEditEvents_SinkHelper();
@@ -215,17 +190,15 @@ namespace VIDEOEDITLib {
         public void remove_Processing(_DVideoEditEvents_ProcessingEventHandler obj) {
             System.Threading.Monitor.Enter(this);
             try {
-                if ((this.m_aEventSinkHelpers != null)) {
+                if (this.m_aEventSinkHelpers != null) {
                     int tmpCount = this.m_aEventSinkHelpers.Count;
                     int i;
-                    for (i = 0; (i < tmpCount); i = (i + 1)) {
+                    for (i = 0; i < tmpCount; i++) {
                         _DVideoEditEvents_SinkHelper tmpSinkHelper = ((_DVideoEditEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
-                        if ((((tmpSinkHelper.m_ProcessingDelegate != null) && ((tmpSinkHelper.m_ProcessingDelegate.Equals(obj) == true))))) {
+                        if (tmpSinkHelper.m_ProcessingDelegate != null && tmpSinkHelper.m_ProcessingDelegate.Equals(obj)) {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(tmpSinkHelper.m_dwCookie);
-                            if ((tmpCount > 1)) {
-                            }
-                            else {
+                            if (tmpCount <= 1) {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
@@ -243,7 +216,7 @@ namespace VIDEOEDITLib {
         public void add_OnPlaying(_DVideoEditEvents_OnPlayingEventHandler obj) {
             System.Threading.Monitor.Enter(this);
             try {
-                if ((((this.m_ConnectionPoint == null) == true))) {
+                if (this.m_ConnectionPoint == null) {
                     this.Init();
                 }
                 _DVideoEditEvents_SinkHelper tmpSinkHelper = new _DVideoEditEvents_SinkHelper();
@@ -261,17 +234,15 @@ namespace VIDEOEDITLib {
         public void remove_OnPlaying(_DVideoEditEvents_OnPlayingEventHandler obj) {
             System.Threading.Monitor.Enter(this);
             try {
-                if ((this.m_aEventSinkHelpers != null)) {
+                if (this.m_aEventSinkHelpers != null) {
                     int tmpCount = this.m_aEventSinkHelpers.Count;
                     int i;
-                    for (i = 0; (i < tmpCount); i = (i + 1)) {
+                    for (i = 0; i < tmpCount; i++) {
                         _DVideoEditEvents_SinkHelper tmpSinkHelper = ((_DVideoEditEvents_SinkHelper)(this.m_aEventSinkHelpers[i]));
-                        if ((((tmpSinkHelper.m_OnPlayingDelegate != null) && ((tmpSinkHelper.m_OnPlayingDelegate.Equals(obj) == true))))) {
+                        if (tmpSinkHelper.m_OnPlayingDelegate != null && tmpSinkHelper.m_OnPlayingDelegate.Equals(obj)) {
                             this.m_aEventSinkHelpers.RemoveAt(i);
                             this.m_ConnectionPoint.Unadvise(tmpSinkHelper.m_dwCookie);
-                            if ((tmpCount > 1)) {
-                            }
-                            else {
+                            if (tmpCount <= 1) {
                                 System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
                                 this.m_ConnectionPoint = null;
                                 this.m_aEventSinkHelpers = null;
