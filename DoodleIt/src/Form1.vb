@@ -3,14 +3,11 @@ Imports System.Drawing.Imaging
 
 
 Public Class Form1
-    Dim bmp As Bitmap
-    Dim img As Image
     ''' <summary>
-    ''' The leading zero does not make this octal, so the value is 100000. Frame files are named
-    ''' from this counter, so names stay six digits long (100000.jpg, 100001.jpg, ...) and sort by
-    ''' name in recording order up to 999999.
+    ''' Frame files are named from this counter, so names stay six digits long (100000.jpg,
+    ''' 100001.jpg, ...) and sort by name in recording order up to 999999.
     ''' </summary>
-    Dim x As Integer = 0100000
+    Dim frameNumber As Integer = 100000
     Private myAlpha As Integer, myUserColor As Color
     Private myPenWidth As Single
     ''' <summary>
@@ -49,14 +46,10 @@ Public Class Form1
 
         ' Loop through the pixels
         Dim i, j As Integer
-        Dim alpha As Integer
-        Dim mypixelcolor As Color
         ' This fills the canvas one pixel at a time; at 640x480 that is 307,200 SetPixel calls.
         For i = 0 To PictureBox1.Width - 1
-            alpha = 255
             For j = 0 To PictureBox1.Height - 1
-                mypixelcolor = System.Drawing.Color.White
-                myBitmap.SetPixel(i, j, mypixelcolor)
+                myBitmap.SetPixel(i, j, System.Drawing.Color.White)
             Next
         Next
 
@@ -130,8 +123,8 @@ Public Class Form1
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Timer1 ticks every 33 ms, which gives about 30 frames per second of drawing time.
-        PictureBox1.Image.Save(Path.Combine(dir, "DoodleIt", "temp", x & ".jpg"))
-        x = x + 1
+        PictureBox1.Image.Save(Path.Combine(dir, "DoodleIt", "temp", frameNumber & ".jpg"))
+        frameNumber = frameNumber + 1
     End Sub
 
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
@@ -172,13 +165,9 @@ Public Class Form1
 
             ' Loop through the pixels
             Dim i, j As Integer
-            Dim alpha As Integer
-            Dim mypixelcolor As Color
             For i = 0 To thePicture.Width - 1
-                alpha = ColorDialog1.Color.A
                 For j = 0 To thePicture.Height - 1
-                    mypixelcolor = ColorDialog1.Color
-                    thePicture.SetPixel(i, j, mypixelcolor)
+                    thePicture.SetPixel(i, j, ColorDialog1.Color)
                 Next
             Next
 
@@ -242,14 +231,10 @@ Public Class Form1
 
             ' Loop through the pixels
             Dim i, j As Integer
-            Dim alpha As Integer
-            Dim mypixelcolor As Color
             For i = 0 To thePicture.Width - 1
-                alpha = 255
                 For j = 0 To thePicture.Height - 1
                     ' Fully opaque pure green, with no red or blue.
-                    mypixelcolor = Color.FromArgb(255, 0, 255, 0)
-                    thePicture.SetPixel(i, j, mypixelcolor)
+                    thePicture.SetPixel(i, j, Color.FromArgb(255, 0, 255, 0))
                 Next
             Next
 
@@ -274,14 +259,10 @@ Public Class Form1
 
             ' Loop through the pixels
             Dim i, j As Integer
-            Dim alpha As Integer
-            Dim mypixelcolor As Color
             For i = 0 To thePicture.Width - 1
-                alpha = 255
                 For j = 0 To thePicture.Height - 1
                     ' Fully opaque pure blue, with no red or green.
-                    mypixelcolor = Color.FromArgb(255, 0, 0, 255)
-                    thePicture.SetPixel(i, j, mypixelcolor)
+                    thePicture.SetPixel(i, j, Color.FromArgb(255, 0, 0, 255))
                 Next
             Next
 
@@ -308,7 +289,7 @@ Public Class Form1
             Next filename
 
             ' Numbering restarts, matching the emptied temp folder.
-            x = 0100000
+            frameNumber = 100000
 
             TrackBar1.Value = 2
             Panel1.Height = TrackBar1.Value + 1
@@ -322,13 +303,9 @@ Public Class Form1
 
             ' Loop through the pixels
             Dim i, j As Integer
-            Dim alpha As Integer
-            Dim mypixelcolor As Color
             For i = 0 To PictureBox1.Width - 1
-                alpha = 255
                 For j = 0 To PictureBox1.Height - 1
-                    mypixelcolor = Color.White
-                    myBitmap.SetPixel(i, j, mypixelcolor)
+                    myBitmap.SetPixel(i, j, Color.White)
                 Next
             Next
 
